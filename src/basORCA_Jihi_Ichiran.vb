@@ -90,4 +90,14 @@ Module basORCA_Jihi_Ichiran
 
     End Function
 
+    'プログラムのフォルダ
+    Public Function Get_AppPath2() As String
+        Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
+    End Function
+
+    'プログラム名（拡張子なし）
+    Public Function Get_AppExeName2() As String
+        Return System.IO.Path.GetFileNameWithoutExtension(System.Reflection.Assembly.GetExecutingAssembly().Location)
+    End Function
+
 End Module
