@@ -65,7 +65,6 @@ Module basORCA_Jihi_Ichiran
         Dim sIniPath As String
         Dim AppPath As String
         Dim stItem As String = ""
-        Dim strBuff As String = ""
 
         AppPath = Get_AppPath2()
         If AppPath.EndsWith("\") = False Then
@@ -81,7 +80,6 @@ Module basORCA_Jihi_Ichiran
 
             ' Same key names as Get_Sys, so saved names load back.
             stItem = "Jihi" & i.ToString
-            strBuff = "自費" & i.ToString
 
             bRet = WritePrivateProfileString("Option", stItem, strJihiName(i), sIniPath)
 
